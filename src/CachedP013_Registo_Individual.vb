@@ -1,0 +1,52 @@
+<Global.System.Drawing.ToolboxBitmapAttribute(GetType(Global.CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
+Public Class CachedP013_Registo_Individual
+    Inherits Global.System.ComponentModel.Component
+    Implements Global.CrystalDecisions.ReportSource.ICachedReport
+    
+    ''' <summary>
+    ''' Builds a new report object on every call, so each cache entry gets its own instance. The
+    ''' component's Site is passed on to it.
+    ''' </summary>
+    Public Overridable Function CreateReport() As Global.CrystalDecisions.CrystalReports.Engine.ReportDocument Implements Global.CrystalDecisions.ReportSource.ICachedReport.CreateReport
+        Dim result As P013_Registo_Individual = New P013_Registo_Individual()
+        result.Site = Me.Site
+        Return result
+    End Function
+    
+    ''' <summary>
+    ''' Returning Nothing gives no per-request key, so this method never tells cached copies apart
+    ''' by request.
+    ''' </summary>
+    Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.Shared.RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+        Dim key As String = Nothing
+        Return key
+    End Function
+    
+    ''' <summary>
+    ''' The setters here and below are empty. Assigned values are dropped and each getter always
+    ''' returns its fixed value.
+    ''' </summary>
+    Public Overridable Property IsCacheable() As Boolean Implements Global.CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+        Get
+            Return true
+        End Get
+        Set
+        End Set
+    End Property
+    
+    Public Overridable Property ShareDBLogonInfo() As Boolean Implements Global.CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+        Get
+            Return false
+        End Get
+        Set
+        End Set
+    End Property
+    
+    Public Overridable Property CacheTimeOut() As Global.System.TimeSpan Implements Global.CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+        Get
+            Return Global.CrystalDecisions.ReportSource.CachedReportConstants.DEFAULT_TIMEOUT
+        End Get
+        Set
+        End Set
+    End Property
+End Class

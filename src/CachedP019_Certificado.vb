@@ -1,0 +1,63 @@
+Imports CrystalDecisions.ReportSource
+
+''' <summary>
+''' The toolbox icon is the "report.bmp" resource looked up in the assembly that holds
+''' ExportOptions.
+''' </summary>
+<System.Drawing.ToolboxBitmap(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
+Public Class CachedP019_Certificado
+	Inherits System.ComponentModel.Component
+	Implements ICachedReport
+	''' <summary>
+	''' Returns Nothing for every request, so nothing from the request tells one cached copy of
+	''' this report from another.
+	''' </summary>
+	Public Overridable Function GetCustomizedCacheKey(request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+		Dim key As String = Nothing
+
+		Return key
+	End Function
+
+	Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
+		Dim report As New P019_Certificado()
+
+		' Each call builds a new report and gives it this component's site, so it sits in the
+		' same container.
+		report.Site = Me.Site
+		Return report
+	End Function
+
+	''' <summary>
+	''' Fixed at True; assigning any value throws NotSupportedException.
+	''' </summary>
+	Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+		Get
+			Return True
+		End Get
+		Set(value As Boolean)
+			Throw New System.NotSupportedException()
+		End Set
+	End Property
+
+	Public Overridable Property ShareDBLogonInfo() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+		Get
+			Return False
+		End Get
+		Set(value As Boolean)
+			Throw New System.NotSupportedException()
+		End Set
+	End Property
+
+	''' <summary>
+	''' The timeout comes from a shared constant, so changing that constant changes every cached
+	''' wrapper.
+	''' </summary>
+	Public Overridable Property CacheTimeOut() As TimeSpan Implements CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+		Get
+			Return CachedReportConstants.DEFAULT_TIMEOUT
+		End Get
+		Set(value As TimeSpan)
+			Throw New System.NotSupportedException()
+		End Set
+	End Property
+End Class

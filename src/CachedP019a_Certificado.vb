@@ -1,0 +1,61 @@
+Imports CrystalDecisions.ReportSource
+
+''' <summary>
+''' The toolbox icon is the "report.bmp" resource in the assembly that holds ExportOptions.
+''' </summary>
+<System.Drawing.ToolboxBitmap(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
+Public Class CachedP019a_Certificado
+	Inherits System.ComponentModel.Component
+	Implements ICachedReport
+	''' <summary>
+	''' Returns Nothing whatever the request, so the request plays no part in telling cached
+	''' copies apart.
+	''' </summary>
+	Public Overridable Function GetCustomizedCacheKey(request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+		Dim key As String = Nothing
+
+		Return key
+	End Function
+
+	Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
+		Dim report As New P019a_Certificado()
+
+
+		' Builds a new report every time and passes on this component's site.
+		report.Site = Me.Site
+		Return report
+	End Function
+
+	''' <summary>
+	''' Fixed at True; any assignment throws NotSupportedException.
+	''' </summary>
+	Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+		Get
+			Return True
+		End Get
+		Set(value As Boolean)
+			Throw New System.NotSupportedException()
+		End Set
+	End Property
+
+	Public Overridable Property ShareDBLogonInfo() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+		Get
+			Return False
+		End Get
+		Set(value As Boolean)
+			Throw New System.NotSupportedException()
+		End Set
+	End Property
+
+	''' <summary>
+	''' Shared constant; editing it changes the timeout of every cached wrapper.
+	''' </summary>
+	Public Overridable Property CacheTimeOut() As TimeSpan Implements CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+		Get
+			Return CachedReportConstants.DEFAULT_TIMEOUT
+		End Get
+		Set(value As TimeSpan)
+			Throw New System.NotSupportedException()
+		End Set
+	End Property
+End Class

@@ -1,0 +1,58 @@
+Imports System.ComponentModel
+
+''' <summary>
+''' Component that serves new P077_Horario_Turma_Sab instances through ICachedReport.
+''' </summary>
+<System.Drawing.ToolboxBitmap(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
+Public Class CachedP077_Horario_Turma_Sab 
+ Inherits Component
+ Implements CrystalDecisions.ReportSource.ICachedReport
+
+	Public Sub New()
+	End Sub
+
+	''' <summary>
+	''' The setters are empty, so these three values are fixed.
+	''' </summary>
+	<Browsable(False)> _
+	Public overridable property IsCacheable() as Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+		Get
+			return true
+		end get
+		set
+		end Set
+	End property
+
+	<Browsable(false)> _
+	Public overridable Property ShareDBLogonInfo() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+		Get 
+			' False means cached instances do not share one database logon.
+			return false
+		end get
+		Set 
+		end Set
+	End Property
+
+	<Browsable(false)> _
+	Public overridable Property CacheTimeOut() As TimeSpan Implements CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+		Get 
+			Return CrystalDecisions.ReportSource.CachedReportConstants.DEFAULT_TIMEOUT
+		End Get
+		Set
+		End Set
+	End Property
+
+	Public overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
+		Dim rpt as new P077_Horario_Turma_Sab 
+		' Site is handed on so the report shares this component's container.
+		rpt.Site = Site
+		return rpt
+	End Function
+
+	Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+		' The request is not read when choosing the key.
+		Dim key as String = nothing
+		' The default is to return Nothing and we'll use the auto-generated Cache key instead.
+		Return key
+	End Function	
+End Class

@@ -1,0 +1,88 @@
+''' <summary>
+''' Report class bound to the embedded "P019b_Certificado.rpt"; its section properties index the
+''' definition by position.
+''' </summary>
+Public Class P019b_Certificado
+	Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+
+	''' <summary>
+	''' Must match the embedded .rpt file name; the setter does nothing.
+	''' </summary>
+	Public Overrides Property ResourceName() As String
+		Get
+			Return "P019b_Certificado.rpt"
+		End Get
+		Set
+			' Do nothing
+		End Set
+	End Property
+
+	Public Overrides Property NewGenerator() As Boolean
+		Get
+			Return True
+		End Get
+		Set
+			' Do nothing
+		End Set
+	End Property
+
+	''' <summary>
+	''' The namespace-qualified name used to find the embedded .rpt; it has to follow any change
+	''' to the namespace or the file name, or the report cannot be loaded.
+	''' </summary>
+	Public Overrides Property FullResourceName() As String
+		Get
+			Return "Reports.P019b_Certificado.rpt"
+		End Get
+		Set
+			' Do nothing
+		End Set
+	End Property
+
+
+	''' <summary>
+	''' Hidden from the property grid and designer serialization. The indexes are positional
+	''' (six sections, 0 to 5), so a section added, removed or moved in the .rpt shifts them.
+	''' </summary>
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	Public ReadOnly Property ReportHeaderSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(0)
+		End Get
+	End Property
+
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	Public ReadOnly Property PageHeaderSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(1)
+		End Get
+	End Property
+
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	Public ReadOnly Property DetailSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(2)
+		End Get
+	End Property
+
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	Public ReadOnly Property DetailSection2() As Global.CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(3)
+		End Get
+	End Property
+
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	Public ReadOnly Property ReportFooterSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(4)
+		End Get
+	End Property
+
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	Public ReadOnly Property PageFooterSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(5)
+		End Get
+	End Property
+End Class
