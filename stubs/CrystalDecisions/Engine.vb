@@ -2,7 +2,6 @@
 ' name a line, in section order; blank lines are skipped.
 Imports System.Collections.ObjectModel
 Imports System.IO
-Imports System.Reflection
 Imports System.Resources
 
 Namespace CrystalDecisions.CrystalReports.Engine
@@ -47,26 +46,22 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class ReportDefinition
-        Private ReadOnly sectionList As New List(Of Section)
-
         Friend Sub New(ByVal layout As Stream)
+            Dim found As New List(Of Section)
             Using reader As New StreamReader(layout)
                 Dim line As String = reader.ReadLine()
                 While line IsNot Nothing
-                    If line.Trim() <> "" Then sectionList.Add(New Section(line.Trim()))
+                    If line.Trim() <> "" Then found.Add(New Section(line.Trim()))
                     line = reader.ReadLine()
                 End While
             End Using
+            Sections = found.AsReadOnly()
         End Sub
 
         ''' <summary>
         ''' The sections in layout order, indexed by position.
         ''' </summary>
         Public ReadOnly Property Sections() As ReadOnlyCollection(Of Section)
-            Get
-                Return sectionList.AsReadOnly()
-            End Get
-        End Property
     End Class
 
     Public Class Section
