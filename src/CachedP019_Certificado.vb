@@ -28,14 +28,14 @@ Public Class CachedP019_Certificado
 	End Function
 
 	''' <summary>
-	''' Fixed at True; assigning any value throws NotSupportedException.
+	''' Fixed at True; assignments are ignored.
 	''' </summary>
 	Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
 		Get
 			Return True
 		End Get
 		Set(value As Boolean)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 
@@ -44,7 +44,7 @@ Public Class CachedP019_Certificado
 			Return False
 		End Get
 		Set(value As Boolean)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 
@@ -57,7 +57,7 @@ Public Class CachedP019_Certificado
 			Return CachedReportConstants.DEFAULT_TIMEOUT
 		End Get
 		Set(value As TimeSpan)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 End Class

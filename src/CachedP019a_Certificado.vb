@@ -27,14 +27,14 @@ Public Class CachedP019a_Certificado
 	End Function
 
 	''' <summary>
-	''' Fixed at True; any assignment throws NotSupportedException.
+	''' Fixed at True; assignments are ignored.
 	''' </summary>
 	Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
 		Get
 			Return True
 		End Get
 		Set(value As Boolean)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 
@@ -43,7 +43,7 @@ Public Class CachedP019a_Certificado
 			Return False
 		End Get
 		Set(value As Boolean)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 
@@ -55,7 +55,7 @@ Public Class CachedP019a_Certificado
 			Return CachedReportConstants.DEFAULT_TIMEOUT
 		End Get
 		Set(value As TimeSpan)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 End Class

@@ -26,14 +26,14 @@ Public Class CachedP01_List_Alunos_Prof
 	End Function
 
 	''' <summary>
-	''' Always True; assigning a value throws NotSupportedException.
+	''' Always True; assignments are ignored.
 	''' </summary>
 	Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
 		Get
 			Return True
 		End Get
 		Set(value As Boolean)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 
@@ -42,7 +42,7 @@ Public Class CachedP01_List_Alunos_Prof
 			Return False
 		End Get
 		Set(value As Boolean)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 
@@ -54,7 +54,7 @@ Public Class CachedP01_List_Alunos_Prof
 			Return CachedReportConstants.DEFAULT_TIMEOUT
 		End Get
 		Set(value As TimeSpan)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 End Class

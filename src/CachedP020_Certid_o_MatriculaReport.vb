@@ -27,14 +27,14 @@ Public Class CachedP020_Certidão_Matricula
 	End Function
 
 	''' <summary>
-	''' Fixed at True; setting it throws NotSupportedException.
+	''' Fixed at True; assignments are ignored.
 	''' </summary>
 	Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
 		Get
 			Return True
 		End Get
 		Set(value As Boolean)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 
@@ -43,7 +43,7 @@ Public Class CachedP020_Certidão_Matricula
 			Return False
 		End Get
 		Set(value As Boolean)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 
@@ -55,7 +55,7 @@ Public Class CachedP020_Certidão_Matricula
 			Return CachedReportConstants.DEFAULT_TIMEOUT
 		End Get
 		Set(value As TimeSpan)
-			Throw New System.NotSupportedException()
+			' Do nothing
 		End Set
 	End Property
 End Class

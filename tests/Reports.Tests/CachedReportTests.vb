@@ -4,10 +4,6 @@ Imports CrystalDecisions.Shared
 Imports Xunit
 
 Public Class CachedReportTests
-    Private Shared ReadOnly RefusingIsCacheable As String() = {
-        "CachedP019_Certificado", "CachedP019_N_Certificado", "CachedP019a_Certificado", "CachedP019b_Certificado",
-        "CachedP019b_N_Certificado", "CachedP01_List_Alunos_Prof", "CachedP020_Certidão_Matricula"}
-
     Public Shared Iterator Function CachedComponents() As IEnumerable(Of Object())
         For Each type As Type In ReportClassTests.Library.GetTypes()
             If GetType(ICachedReport).IsAssignableFrom(type) Then Yield New Object() {type.Name}
@@ -45,14 +41,15 @@ Public Class CachedReportTests
     End Sub
 
     <Theory, MemberData(NameOf(CachedComponents))>
-    Public Sub AssigningIsCacheableIsRefusedOrIgnored(ByVal name As String)
+    Public Sub AssigningItsSettingsIsIgnored(ByVal name As String)
         Dim cached As ICachedReport = Create(name)
 
-        If RefusingIsCacheable.Contains(name) Then
-            Assert.Throws(Of NotSupportedException)(Sub() cached.IsCacheable = False)
-        Else
-            cached.IsCacheable = False
-            Assert.True(cached.IsCacheable)
-        End If
+        cached.IsCacheable = False
+        cached.ShareDBLogonInfo = True
+        cached.CacheTimeOut = TimeSpan.FromSeconds(1)
+
+        Assert.True(cached.IsCacheable)
+        Assert.False(cached.ShareDBLogonInfo)
+        Assert.Equal(CachedReportConstants.DEFAULT_TIMEOUT, cached.CacheTimeOut)
     End Sub
 End Class
