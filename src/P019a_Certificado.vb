@@ -45,7 +45,7 @@ Public Class P019a_Certificado
 	''' is positional, so adding, removing or moving a section in the .rpt shifts all the
 	''' indexes after it.
 	''' </summary>
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property ReportHeaderSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(0)
@@ -56,28 +56,28 @@ Public Class P019a_Certificado
 	''' The name's number does not follow the order: ReportHeaderSection3 is index 1 and
 	''' ReportHeaderSection2 is index 2. Go by the index, not the suffix.
 	''' </summary>
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property ReportHeaderSection3() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(1)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property ReportHeaderSection2() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(2)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property PageHeaderSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(3)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property GroupHeaderSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(4)
@@ -88,35 +88,35 @@ Public Class P019a_Certificado
 	''' DetailSection3 comes before DetailSection1 here (index 5 against 6); the suffixes do not
 	''' give the order.
 	''' </summary>
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property DetailSection3() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(5)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property DetailSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(6)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property GroupFooterSection2() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(7)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property ReportFooterSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(8)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property ReportFooterSection2() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(9)
@@ -126,7 +126,7 @@ Public Class P019a_Certificado
 	''' <summary>
 	''' Last section, index 10; a report with fewer sections makes this getter fail.
 	''' </summary>
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property PageFooterSection3() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(10)

@@ -44,14 +44,14 @@ Public Class P01_List_Alunos_Prof
 	''' Hidden from the property grid and designer serialization. The indexes are positional: a
 	''' section added, removed or moved in the .rpt shifts the indexes after it.
 	''' </summary>
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property ReportHeaderSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(0)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property PageHeaderSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(1)
@@ -62,28 +62,28 @@ Public Class P01_List_Alunos_Prof
 	''' DetailSection2 comes before DetailSection1 (index 2 against 3); go by the index, not the
 	''' name's number.
 	''' </summary>
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property DetailSection2() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(2)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property DetailSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(3)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property ReportFooterSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(4)
 		End Get
 	End Property
 
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property PageFooterSection1() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(5)
@@ -93,7 +93,7 @@ Public Class P01_List_Alunos_Prof
 	''' <summary>
 	''' Last section, index 6; this getter fails if the .rpt has fewer sections.
 	''' </summary>
-	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable((False))> _
+	<Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden), Global.System.ComponentModel.Browsable(False)> _
 	Public ReadOnly Property PageFooterSection2() As Global.CrystalDecisions.CrystalReports.Engine.Section
 		Get
 			Return Me.ReportDefinition.Sections(6)
